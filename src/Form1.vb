@@ -52,6 +52,19 @@ Public Class Form1
         ' fire for that initial state.
         nm = "on"
 
+        ' The all-users and the current user's Start Menu folders. The target is read before adding,
+        ' so the three lists stay at one index; a shortcut whose target cannot be read is left out.
+        Dim lnks As List(Of String) = GetFilesRecursive(Environ("ProgramData") + "\Microsoft\Windows\Start Menu")
+        lnks.AddRange(GetFilesRecursive(Environ("AppData") + "\Microsoft\Windows\Start Menu"))
+        For Each lnk As String In lnks
+            Try
+                Dim target As String = GetLnkTarget(lnk)
+                MetroComboBox1.Items.Add(Path.GetFileNameWithoutExtension(lnk))
+                MetroComboBox2.Items.Add(lnk)
+                MetroComboBox3.Items.Add(target)
+            Catch ex As Exception
+            End Try
+        Next
 
     End Sub
 
@@ -204,7 +217,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox1.Click
         Dim link As String = "http://www.tilepublisher.example"
         Process.Start(link)
     End Sub

@@ -7,7 +7,7 @@ Imports System.Drawing
 Imports Microsoft.Win32
 
 Public Class Form1
-    Dim nm As String
+    Dim showName As String
     ''' <summary>
     ''' Walks the tree with an explicit stack instead of recursion, collecting every file matching
     ''' "*.lnk*". Visit order is not sorted.
@@ -50,7 +50,7 @@ Public Class Form1
         frgtxt.SelectedIndex = 1
         ' This must match the toggle's designer default of Checked, since CheckedChanged does not
         ' fire for that initial state.
-        nm = "on"
+        showName = "on"
 
         ' The all-users and the current user's Start Menu folders. The target is read before adding,
         ' so the three lists stay at one index; a shortcut whose target cannot be read is left out.
@@ -91,8 +91,8 @@ Public Class Form1
             arrlin(1) = ary2.Text
             ' The typed colour is written as is. Only the preview parses it.
             arrlin(2) = ary3.Text + MetroTextBox1.Text + arys.Text
-            ' nm is always "on" or "off".
-            arrlin(3) = ary4.Text + nm + arys.Text
+            ' showName is always "on" or "off".
+            arrlin(3) = ary4.Text + showName + arys.Text
 
             arrlin(4) = ary5.Text + frgtxt.SelectedItem + arys.Text + "/>"
             arrlin(5) = ary6.Text
@@ -192,9 +192,9 @@ Public Class Form1
 
     Private Sub MetroToggle1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles MetroToggle1.CheckedChanged
         If MetroToggle1.Checked = True Then
-            nm = "on"
+            showName = "on"
         Else
-            nm = "off"
+            showName = "off"
         End If
     End Sub
 

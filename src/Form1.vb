@@ -74,17 +74,14 @@ Public Class Form1
             ' "C:\App\foo.exe" gives "C:\App\foo.visualelementsmanifest.xml". With no selection
             ' the index is -1, which throws and ends in the error box.
             Dim manifest As String = Path.GetDirectoryName(MetroComboBox3.Items(MetroComboBox1.SelectedIndex)) + "\" + Path.GetFileNameWithoutExtension(MetroComboBox3.Items(MetroComboBox1.SelectedIndex)) + ".visualelementsmanifest.xml"
-            Dim fs As FileStream = Nothing
             If Not File.Exists(manifest) Then
                 ' File.Create returns an open stream. It is disposed at once so the writer below
                 ' can open the same file.
-                fs = File.Create(manifest)
-                Using fs
+                Using File.Create(manifest)
                 End Using
             End If
 
 
-            Dim filename As String = manifest
             ' Six slots, 0 to 5, one per written line.
             Dim arrlin(5) As String
             arrlin(0) = ary1.Text
@@ -96,7 +93,7 @@ Public Class Form1
 
             arrlin(4) = ary5.Text + frgtxt.SelectedItem + arys.Text + "/>"
             arrlin(5) = ary6.Text
-            Dim sw As New StreamWriter(filename)
+            Dim sw As New StreamWriter(manifest)
 
             For i As Integer = 0 To 5 Step 1
                 sw.WriteLine(arrlin(i))
@@ -218,12 +215,10 @@ Public Class Form1
     End Sub
 
     Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox1.Click
-        Dim link As String = "http://www.tilepublisher.example"
-        Process.Start(link)
+        Process.Start("http://www.tilepublisher.example")
     End Sub
 
     Private Sub MetroLabel7_Click(sender As System.Object, e As System.EventArgs) Handles MetroLabel7.Click
-        Dim link As String = "http://www.facebook.com/sample.author"
-        Process.Start(link)
+        Process.Start("http://www.facebook.com/sample.author")
     End Sub
 End Class
